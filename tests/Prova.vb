@@ -11,7 +11,7 @@ Public MustInherit Class Prova
     Implements IDisposable
 
     Protected ReadOnly Documenti As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
-    Protected ReadOnly Dmi As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Protected ReadOnly Dmi As String = Path.Combine(Documenti, Path.GetRandomFileName())
 
     Protected Sub New()
         ' Never the real My Documents of the person who runs the tests.
